@@ -1,0 +1,3 @@
+Public Class web
+
+End Class
