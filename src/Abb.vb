@@ -138,7 +138,7 @@ Public Class Abb
     ''' rendered page.
     ''' </summary>
     Public Sub HlpFR()
-        HelpFr.Line1 = "<b>1. Comment télécharger une série de fichiers ayants un ordre dans leurs adresses web<b><br><br>Ecrire ou copier puis coller l'adresse d'une des pages dans la zone des adresses.<br>"
+        HelpFr.Line1 = "<b>1. Comment télécharger une série de fichiers ayants un ordre dans leurs adresses web</b><br><br>Ecrire ou copier puis coller l'adresse d'une des pages dans la zone des adresses.<br>"
         HelpFr.Line2 = "Puis modifier-la comme il est vu dans les 2 exemples ci-dessous.<br>"
         HelpFr.Line3 = "Cliquer sur le bouton Télécharger et choisir dans quel repertoir vous voulez déposer<br>"
         HelpFr.Line4 = "les fichiers téléchargés. On est oblégé de marquer quelque texte dans la zone de texte <br>"
@@ -168,7 +168,7 @@ Public Class Abb
         HelpFr.Line28 = "<font color=#0000FF>http://www.magazine/revue(1:31)_[1:12]_200{5:7}/numero(1:31)_[1:12]_200{5:7}.pdf</font><br>"
     End Sub
     Public Sub HlpENG()
-        HelpENG.Line1 = "<b>1. How to dounload many files having some numeration order in their web address<b><br><br>Write or copy/paste the web address in the address text zone.<br>"
+        HelpENG.Line1 = "<b>1. How to dounload many files having some numeration order in their web address</b><br><br>Write or copy/paste the web address in the address text zone.<br>"
         HelpENG.Line2 = "Then modify it as shown in the 2 examples hereunder.<br>"
         HelpENG.Line3 = "Click on the button download and select in any folder you like to save the downloaded files<br>"
         HelpENG.Line4 = "You have also to write some text in the save dialog box even if we don't use this text <br>"
@@ -200,7 +200,7 @@ Public Class Abb
 
 
     Public Sub HlpAr()
-        HelpAr.Line1 = "<b>1. .كيف تحمل دفعة واحدة مجموعة (كبيرة) من الملفات الموجودة على الانترنت والتي تملك تسلسل معين في عنوانها <b><br><br>  اكتب أو قم بقص ولصق عنوان صفحة الانترنت المراد التحميل منها-عنوان أحد الملفات على الانترنت <br>"
+        HelpAr.Line1 = "<b>1. .كيف تحمل دفعة واحدة مجموعة (كبيرة) من الملفات الموجودة على الانترنت والتي تملك تسلسل معين في عنوانها </b><br><br>  اكتب أو قم بقص ولصق عنوان صفحة الانترنت المراد التحميل منها-عنوان أحد الملفات على الانترنت <br>"
         HelpAr.Line2 = " ثم قم بتعديل هذا العنوان كما هو موضح في المثالين أدناه <br>"
         HelpAr.Line3 = "  اضغط على زر تحميل واختر المجلد الذي ترغب بوضع الملفات التي سيحملها البرنامج ضمنه <br>"
         HelpAr.Line4 = "  تعامل مع هذه الخطوة كما لو أنك تريد حفظ ملف تماما فيجب عليك ملئ أي نص في مستطيل اختيار اسم الملف مع أن هذا النص لا هدف له سوى إتمام عملية اختيار المجلد <br>"

@@ -7,9 +7,9 @@ Public Class Form3
     Sub LoadAllLinksToFolder(ByVal sFileUrl As String, ByVal sDist As String)
         Cursor = Cursors.WaitCursor
 
-        ' Any error skips to the next statement, so a failed read or download never stops the scan
-        ' and is never reported.
-        On Error Resume Next ' ignore any errors!
+        ' An error in reading the file ends the scan with its message. A link that fails to download
+        ' is skipped, and msg2 tells of it at the end.
+        On Error GoTo Failed
 
         Dim nI As Long
         Dim I As Long
@@ -25,6 +25,7 @@ Public Class Form3
         Dim sExt As String
         Dim s1 As String
         Dim s2 As String
+        Dim bFailed As Boolean
 
         'INIT THE VERIABLES
         sLink = ""
@@ -42,16 +43,15 @@ Public Class Form3
         n1 = 0
 
         Do Until EOF(1)
-            ' Input reads one comma- or quote-delimited field rather than a whole line, so n1
-            ' counts fields read.
-            Input(1, sLine)
+            ' LineInput reads one whole line, so n1 is the line number.
+            sLine = LineInput(1)
 
             n1 = n1 + 1 'count the lines
 
             'START READ FROM BEGINNING OF FILE 
-            For nI = 1 To sLine.Length - 4
-                ' Stopping 4 short of the end keeps 5 characters available for the "href=" test;
-                ' an empty field skips the loop.
+            For nI = 1 To sLine.Length
+                ' Near the end Mid gives fewer than 5 characters, so the "href=" test fails there;
+                ' an empty line skips the loop.
                 If Mid(sLine, nI, 5) = "href=" Or Mid(sLine, nI, 6) = "href =" Then
 
                     nLinkLen = 1 ' BEGIN NEW SEARCH FOR A LINK
@@ -96,6 +96,7 @@ Public Class Form3
                             ' the save path.
                             If Mid(sLine, I, 1) <> ":" And Mid(sLine, I, 1) <> "/" And Mid(sLine, I, 1) <> "\" And Mid(sLine, I, 1) <> "<" And n2 < 20 And Mid(sLine, I, 1) <> Form2.Button3.Tag Then
                                 sLinkName = sLinkName + Mid(sLine, I, 1)
+                                n2 = n2 + 1
 
                             Else : Exit For
                             End If
@@ -107,13 +108,14 @@ Public Class Form3
                         sExt = ""
                         nExtFound = 0
                         ' The extension is taken from the 8 characters before ">": for "ef=x.zip>"
-                        ' the characters after "." give "zip".
-                        For I = nI - 8 To nI - 1
-                            ' Exit Sub ends the whole scan, not just this link, and skips the
-                            ' cursor reset and FileClose below.
+                        ' the characters after "." give "zip". Near the start of a line the window is
+                        ' shorter.
+                        For I = Math.Max(1, nI - 8) To nI - 1
+                            ' A "<" ends the search for this link only: it has no extension.
                             If Mid(sLine, I, 1) = "<" Then
                                 ' RETURN NO EXT FOUND!
-                                Exit Sub
+                                sExt = ""
+                                Exit For
                             End If
 
                             If nExtFound = 1 And Mid(sLine, I, 1) <> " " And Mid(sLine, I, 1) <> Form2.Button3.Tag Then
@@ -141,6 +143,7 @@ Public Class Form3
                         bIsOk = IsOK(sExt)
 
                         If bIsOk Then G = Form1.DownloadFile(sFileToDownLoadFrm, sLinkName)
+                        If bIsOk And G = False Then bFailed = True
 
 
                         'INITIALIZE
@@ -155,6 +158,12 @@ Public Class Form3
         Cursor = Cursors.Default ' cursor to default pointer shape!
 
         FileClose(1)
+        If bFailed Then MsgBox(Abb.MsGDef.msg2)
+        Exit Sub
+Failed:
+        Cursor = Cursors.Default
+        FileClose(1)
+        MsgBox(Err.Description)
     End Sub
 
 

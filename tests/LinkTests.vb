@@ -19,6 +19,19 @@ Public Class LinkTests
     End Sub
 
     <Fact>
+    Public Sub Form3ReadsWholeLinesAndGoesOnPastShortAndSplitLinks()
+        Using s As New Server("a,b.pdf", "d.pdf")
+            Dim l2 As String = Link(s, "a,b.pdf", "AB")
+            Dim l5 As String = "<a href=""" & s.Url & "d.pdf"">"
+            File.WriteAllLines(s.Root & "/links.html", New String() {"<a href=>Top</a>", l2, "<a href=""" & s.Url & "c.pdf""", ">C</a>", l5, "Doc</a>", Link(s, "gone.pdf", "Gone")})
+            Dim n As Integer
+            Run(Sub(f) n = Boxes(Sub() f.Form3.LoadAllLinksToFolder(s.Root & "/links.html", s.Out)))
+            Assert.Equal(1, n)
+            Assert.Equal(New String() {l5.Length & "5.pdf", "AB" & (l2.IndexOf(">") + 1) & "2.pdf"}, s.Arrived())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Form3CountsHtmAsHtmlSkipsUntickedAndTakesTheOwnExtension()
         Using s As New Server("a.htm", "b.zip", "c.txt", "d.rar")
             File.WriteAllLines(s.Root & "/links.html", New String() {Link(s, "a.htm", "A"), Link(s, "b.zip", "B"), Link(s, "c.txt", "C"), Link(s, "d.rar", "D")})

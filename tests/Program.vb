@@ -24,4 +24,22 @@ Module Program
         t.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
+
+    ''' <summary>
+    ''' Runs body on the calling thread, closing each message box that it shows, and gives how many
+    ''' there were.
+    ''' </summary>
+    Public Function Boxes(ByVal body As Action) As Integer
+        Dim seen As New List(Of Windows.Forms.Form)
+        Dim t As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each w As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().ToArray()
+                                   If w.Modal And Not seen.Contains(w) Then seen.Add(w) : w.Close()
+                               Next
+                           End Sub
+        t.Start()
+        body()
+        t.Dispose()
+        Return seen.Count
+    End Function
 End Module
