@@ -3,7 +3,7 @@ Imports System.IO
 
 Public Class Form3
     Public bIsOk As Boolean
-    Public G
+    Public bDownloaded As Boolean
     Sub LoadAllLinksToFolder(ByVal sFileUrl As String, ByVal sDist As String)
         Cursor = Cursors.WaitCursor
 
@@ -14,17 +14,17 @@ Public Class Form3
         Dim nI As Long
         Dim I As Long
         Dim nLenOfChar As Long
-        Dim nLinkLen As Long
-        Dim n2 As Long
+        Dim nLinkFound As Long
+        Dim nNameLen As Long
         Dim nExtFound As Long
-        Dim n1 As Long
+        Dim nLine As Long
         Dim sLine As String
         Dim sFileToDownLoadFrm As String
         Dim sLink As String
         Dim sLinkName As String
         Dim sExt As String
-        Dim s1 As String
-        Dim s2 As String
+        Dim sColumn As String
+        Dim sLineNo As String
         Dim bFailed As Boolean
 
         'INIT THE VERIABLES
@@ -40,13 +40,13 @@ Public Class Form3
 
         'READ FILE LINE BY LINE UNTIL EOF
 
-        n1 = 0
+        nLine = 0
 
         Do Until EOF(1)
-            ' LineInput reads one whole line, so n1 is the line number.
+            ' LineInput reads one whole line, so nLine is the line number.
             sLine = LineInput(1)
 
-            n1 = n1 + 1 'count the lines
+            nLine = nLine + 1 'count the lines
 
             'START READ FROM BEGINNING OF FILE 
             For nI = 1 To sLine.Length
@@ -54,7 +54,7 @@ Public Class Form3
                 ' an empty line skips the loop.
                 If Mid(sLine, nI, 5) = "href=" Or Mid(sLine, nI, 6) = "href =" Then
 
-                    nLinkLen = 1 ' BEGIN NEW SEARCH FOR A LINK
+                    nLinkFound = 1 ' BEGIN NEW SEARCH FOR A LINK
                     sFileToDownLoadFrm = ""
 
                     If Mid(sLine, nI, 5) = "href=" Then
@@ -66,7 +66,7 @@ Public Class Form3
                     'FIND ALL LETTERS
 
                     For I = nI + nLenOfChar To sLine.Length
-                        ' The link target runs up to the next ">" or the end of the field,
+                        ' The link target runs up to the next ">" or the end of the line,
                         ' dropping every character equal to Form2.Button3.Tag.
                         If Mid(sLine, I, 1) = ">" Then
                             Exit For
@@ -80,23 +80,23 @@ Public Class Form3
                 Else
 
                     'ANALYZE LINK ' IF WHOLE PART OF LINK IS FOUND ANALYZE IT
-                    If nLinkLen = 1 And Mid(sLine, nI, 1) = ">" Then
+                    If nLinkFound = 1 And Mid(sLine, nI, 1) = ">" Then
                         ' Clearing the flag means only the first ">" after an href is analysed.
-                        nLinkLen = 0
+                        nLinkFound = 0
 
                         'GET FILETODOWNLOADNAME
 
                         sLinkName = ""
 
-                        n2 = 0
+                        nNameLen = 0
 
                         For I = nI + 1 To sLine.Length
 
                             ' The name stops at ":", "/", "\" or "<", so it cannot add folders to
                             ' the save path.
-                            If Mid(sLine, I, 1) <> ":" And Mid(sLine, I, 1) <> "/" And Mid(sLine, I, 1) <> "\" And Mid(sLine, I, 1) <> "<" And n2 < 20 And Mid(sLine, I, 1) <> Form2.Button3.Tag Then
+                            If Mid(sLine, I, 1) <> ":" And Mid(sLine, I, 1) <> "/" And Mid(sLine, I, 1) <> "\" And Mid(sLine, I, 1) <> "<" And nNameLen < 20 And Mid(sLine, I, 1) <> Form2.Button3.Tag Then
                                 sLinkName = sLinkName + Mid(sLine, I, 1)
-                                n2 = n2 + 1
+                                nNameLen = nNameLen + 1
 
                             Else : Exit For
                             End If
@@ -129,21 +129,21 @@ Public Class Form3
                         Next
 
                         'PUTT TOGETHET
-                        s1 = Str(nI)
-                        s2 = Str(n1)
-                        ' Str puts a leading space before a positive number, as in Str(12) = "
-                        ' 12", and Mid from 2 drops it.
-                        s1 = Mid(s1, 2, s1.Length - 1)
-                        s2 = Mid(s2, 2, s2.Length - 1)
+                        sColumn = Str(nI)
+                        sLineNo = Str(nLine)
+                        ' Str puts a leading space before a positive number, as in Str(12) = " 12",
+                        ' and Mid from 2 drops it.
+                        sColumn = Mid(sColumn, 2, sColumn.Length - 1)
+                        sLineNo = Mid(sLineNo, 2, sLineNo.Length - 1)
 
-                        ' For example, text "Report" at column 35 of field 2 with "pdf" gives
+                        ' For example, text "Report" at column 35 of line 2 with "pdf" gives
                         ' "Report352.pdf".
-                        sLinkName = sLinkName + s1 + s2 + "." + sExt
+                        sLinkName = sLinkName + sColumn + sLineNo + "." + sExt
                         sLinkName = Form1.FindJusqDSlash(sDist) & sLinkName 'ADD PATH 
                         bIsOk = IsOK(sExt)
 
-                        If bIsOk Then G = Form1.DownloadFile(sFileToDownLoadFrm, sLinkName)
-                        If bIsOk And G = False Then bFailed = True
+                        If bIsOk Then bDownloaded = Form1.DownloadFile(sFileToDownLoadFrm, sLinkName)
+                        If bIsOk And bDownloaded = False Then bFailed = True
 
 
                         'INITIALIZE
